@@ -855,6 +855,31 @@ Partial Public Class Form1
         wMove(Me.Handle)
     End Sub
 
+    ''' <summary>
+    ''' Shows the running time while a race runs, in the form cars writes at the finish.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        lblShowEndTime.Text = "Elapsed Seconds: " & Int(stpWatchInfo.Elapsed.TotalSeconds)
+    End Sub
+
+    ''' <summary>
+    ''' Unchecking Sound stops a sound that is playing; either way the keyboard goes back to the
+    ''' answer box.
+    ''' </summary>
+    Private Sub chkSound_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSound.CheckedChanged
+        If chkSound.Checked = False Then
+            My.Computer.Audio.Stop()
+        End If
+        TextBox1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' A click on the finish flag hands the keyboard back to the answer box.
+    ''' </summary>
+    Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
+        TextBox1.Focus()
+    End Sub
+
 
     ''' <summary>
     ''' Moves the visible picture one position along PictureBox1 to PictureBox9. Each call handles
