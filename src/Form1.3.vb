@@ -53,7 +53,7 @@ Partial Public Class Form1
             sw.WriteLine(Democount)
             sw.Close()
         ElseIf b = True Then
-            Dim swp As StreamWriter = File.AppendText("C:\zobedn3.txt")
+            Dim swp As StreamWriter = File.AppendText("C:\zobedn3.TXT")
             swp.WriteLine(Democount + b)
             swp.Close()
         End If

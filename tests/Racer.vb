@@ -10,14 +10,22 @@ Module Racer
     Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
     Declare Function XFlush Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
     Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (ByVal display As IntPtr, ByVal screen As Integer, ByVal x As Integer, ByVal y As Integer, ByVal delay As Integer) As Integer
+    Declare Function XKeysymToKeycode Lib "libX11.so.6" (ByVal display As IntPtr, ByVal keysym As IntPtr) As Byte
+    Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (ByVal display As IntPtr, ByVal keycode As Integer, ByVal press As Integer, ByVal delay As Integer) As Integer
     Declare Function XTestFakeButtonEvent Lib "libXtst.so.6" (ByVal display As IntPtr, ByVal button As Integer, ByVal press As Integer, ByVal delay As Integer) As Integer
+
+    ''' <summary>
+    ''' A new empty temporary folder.
+    ''' </summary>
+    Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+    End Function
 
     ''' <summary>
     ''' Shows a new Form1 in a fresh temporary working folder: a fresh install, behind the trial check.
     ''' </summary>
     Function StartForm(Optional ByVal folder As String = Nothing) As Form1
-        If folder Is Nothing Then folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Environment.CurrentDirectory = folder
+        Environment.CurrentDirectory = If(folder, NewFolder())
         Dim form As New Form1
         form.Show()
         Application.DoEvents()
@@ -106,6 +114,17 @@ Module Racer
         hand.Start()
         WaitFor(Function() Not hand.IsAlive, 5000)
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Presses and releases the key with this X keysym on the focused window.
+    ''' </summary>
+    Sub PressKey(ByVal keysym As Integer)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim key = XKeysymToKeycode(display, New IntPtr(keysym))
+        XTestFakeKeyEvent(display, key, 1, 0)
+        XTestFakeKeyEvent(display, key, 0, 0)
+        XCloseDisplay(display)
     End Sub
 
 End Module
