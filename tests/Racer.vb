@@ -63,6 +63,24 @@ Module Racer
     End Function
 
     ''' <summary>
+    ''' Runs a whole race of eight right answers; returns the texts of the message boxes it opened.
+    ''' </summary>
+    Function Race(ByVal form As Form1) As List(Of String)
+        Dim messages As New List(Of String)
+        For place = 1 To 8
+            messages.AddRange(Answer(form))
+        Next
+        Return messages
+    End Function
+
+    ''' <summary>
+    ''' The names of the bike pictures on the track, PictureBox1 to PictureBox18, that show.
+    ''' </summary>
+    Function BikesShown(ByVal form As Form1) As String()
+        Return Enumerable.Range(1, 18).Select(Function(n) "PictureBox" & n).Where(Function(name) form.Controls(name).Visible).ToArray()
+    End Function
+
+    ''' <summary>
     ''' Presses the button, closing each message box that the press opens; returns their texts.
     ''' </summary>
     Function Press(ByVal button As Button) As List(Of String)
