@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Text.RegularExpressions
-
 ''' <summary>
 ''' Starts Form1 as the program does and plays it as a user would.
 ''' </summary>
