@@ -16,4 +16,17 @@ Public Class DeckTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MultiplicationDeckAsksEachFactOnceWithItsAnswer()
+        Using form = StartForm()
+            form.RadioButton2.PerformClick()
+            Dim side = Function(name As String) CType(GetType(Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), String())
+            Dim questions = side("SideA"), answers = side("SideB")
+            Assert.Equal(231, questions.Skip(1).Take(231).Distinct().Count())
+            For card = 1 To 231
+                Assert.Equal(RightAnswer(questions(card)), CInt(answers(card)))
+            Next
+        End Using
+    End Sub
+
 End Class
