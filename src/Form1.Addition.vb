@@ -513,9 +513,8 @@ Partial Public Class Form1
         ' Rnd returns a Single that is at least 0 and below 1, so NumberCards * Rnd() lies from 0
         ' up to but not including 231. Fix drops the fraction, giving 0 to 230, and adding 1
         ' shifts this to the card range 1 to 231. For example, Rnd = 0.5 gives 115.5, Fix gives
-        ' 115, and Subscript becomes 116, the card "5 + 12 = ?". Rnd = 0 gives card 1. The value
-        ' is already whole, so CInt only changes its type.
-        Subscript = CInt(Fix(NumberCards * Rnd()) + 1)
+        ' 115, and Subscript becomes 116, the card "5 + 12 = ?". Rnd = 0 gives card 1.
+        Subscript = Fix(NumberCards * Rnd()) + 1
         ' Only the question is shown, and its answer stays in SideB(Subscript) for the card now on
         ' screen.
         lblQuestion.Text = SideA(Subscript)

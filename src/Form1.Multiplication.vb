@@ -522,7 +522,7 @@ Partial Public Class Form1
         ' Only the question side is displayed here. The matching answer stays in SideB at the same
         ' Subscript, so anything that checks the typed answer must read SideB with this same
         ' index.
-        lblQuestion.text = SideA(subscript)
+        lblQuestion.Text = SideA(Subscript)
 
     End Sub
 End Class

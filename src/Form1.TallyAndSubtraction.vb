@@ -670,7 +670,7 @@ Partial Public Class Form1
         TextBox1.Focus()
         Subscript = 1
         Randomize()
-        Subscript = (Fix(NumberCards * Rnd())) + 1
+        Subscript = Fix(NumberCards * Rnd()) + 1
         lblQuestion.Text = SideA(Subscript)
     End Sub
 
